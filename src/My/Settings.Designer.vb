@@ -12,7 +12,7 @@ Namespace My
         
         Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
         
-#Region "Az automatikus mentési szolgáltatás My.Settings feature"
+#Region "A My.Settings automatikus mentési szolgáltatása"
 #If _MyType = "WindowsForms" Then
     Private Shared addedHandler As Boolean
 

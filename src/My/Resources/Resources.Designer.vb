@@ -6,7 +6,7 @@ Imports System
 Namespace My.Resources
     
     '''<summary>
-    '''  Egy helyett többnyelvű karakterláncok keresése, stb.
+    '''  Erősen típusos erőforrásosztály honosított karakterláncok és egyebek kereséséhez.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "2.0.0.0"),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -33,9 +33,8 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Lecseréli az aktuális szál CurrentUICulture tulajdonságát az összes
-        '''  erőforrás-hozzárendelés elvetésével, az aktuális szál CurrentUICulture
-        '''  tulajdonságában megadott, aktuális nyelv használatával.
+        '''  Felülbírálja az aktuális szál CurrentUICulture tulajdonságát minden olyan
+        '''  erőforrás-keresésnél, amely ezt az erősen típusos erőforrásosztályt használja.
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Friend Property Culture() As Global.System.Globalization.CultureInfo
@@ -48,7 +47,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo1() As System.Drawing.Bitmap
             Get
@@ -58,7 +57,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo1a() As System.Drawing.Bitmap
             Get
@@ -68,7 +67,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo2() As System.Drawing.Bitmap
             Get
@@ -78,7 +77,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo2a() As System.Drawing.Bitmap
             Get
@@ -88,7 +87,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo3() As System.Drawing.Bitmap
             Get
@@ -98,7 +97,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo3a() As System.Drawing.Bitmap
             Get
@@ -108,7 +107,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo4() As System.Drawing.Bitmap
             Get
@@ -118,7 +117,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property hajo4a() As System.Drawing.Bitmap
             Get
@@ -128,7 +127,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property lo() As System.Drawing.Bitmap
             Get
@@ -138,7 +137,7 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Hasonló az innen adódó (Bitmap) cellára.
+        '''  Megkeres egy System.Drawing.Bitmap típusú honosított erőforrást.
         '''</summary>
         Friend ReadOnly Property tuz() As System.Drawing.Bitmap
             Get
